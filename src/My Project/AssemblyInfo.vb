@@ -1,0 +1,2 @@
+<Assembly: AssemblyVersion(VersionInfo.AssemblyVersion)>
+<Assembly: AssemblyFileVersion(VersionInfo.AssemblyVersion)>
